@@ -273,7 +273,7 @@ Public Class Form1
             System.IO.File.WriteAllLines("rna.ini", file)
         ElseIf ComboBox2.SelectedItem = "Hungarian" Then
             Dim file() As String = System.IO.File.ReadAllLines("rna.ini")
-            file(19) = "DEFAULT_LANGUAGE = *,hu"
+            file(19) = "DEFAULT_LANGUAGE = hun,hu"
             System.IO.File.WriteAllLines("rna.ini", file)
         ElseIf ComboBox2.SelectedItem = "Polish" Then
             Dim file() As String = System.IO.File.ReadAllLines("rna.ini")
