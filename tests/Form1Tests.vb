@@ -37,15 +37,17 @@ Public Class Form1Tests
         Return form
     End Function
 
+    ' What the five controls that Load fills show: skip intro, difficulty, match time, language, player.
+    Private Shared Function Shown(form As Object) As Object()
+        Dim skipIntro = If(form.Controls("RadioButton1").Checked, "Yes", If(form.Controls("RadioButton2").Checked, "No", Nothing))
+        Return {skipIntro, form.Controls("ComboBox1").SelectedItem, form.Controls("TextBox1").Text,
+                form.Controls("ComboBox2").SelectedItem, form.Controls("ComboBox3").SelectedItem}
+    End Function
+
     <Fact>
     Public Sub Load_FillsTheFiveControlsFromRnaIni()
         WriteIni()
-        Dim form = Open()
-        Assert.True(form.Controls("RadioButton2").Checked)
-        Assert.Equal("World Class", form.Controls("ComboBox1").SelectedItem)
-        Assert.Equal("6", form.Controls("TextBox1").Text)
-        Assert.Equal("French", form.Controls("ComboBox2").SelectedItem)
-        Assert.Equal("Alexis Sanchez", form.Controls("ComboBox3").SelectedItem)
+        Assert.Equal({"No", "World Class", "6", "French", "Alexis Sanchez"}, Shown(Open()))
     End Sub
 
     <Fact>
@@ -68,29 +70,21 @@ Public Class Form1Tests
         expected(39) = "FREE_ROAM_DEMO_PLAYERID=179527"
         Assert.Equal(expected, File.ReadAllLines("rna.ini"))
 
-        Dim again = Open()
-        Assert.True(again.Controls("RadioButton1").Checked)
-        Assert.Equal("Legendary", again.Controls("ComboBox1").SelectedItem)
-        Assert.Equal("8", again.Controls("TextBox1").Text)
-        Assert.Equal("Hungarian", again.Controls("ComboBox2").SelectedItem)
-        Assert.Equal("Remy", again.Controls("ComboBox3").SelectedItem)
+        Assert.Equal({"Yes", "Legendary", "8", "Hungarian", "Remy"}, Shown(Open()))
     End Sub
 
     <Fact>
     Public Sub WithoutRnaIni_TheFormOpensWithNothingSelected()
         Dim form = Open()
         Assert.True(form.Visible)
-        Assert.False(form.Controls("RadioButton1").Checked OrElse form.Controls("RadioButton2").Checked)
-        Assert.Equal(-1, form.Controls("ComboBox1").SelectedIndex)
-        Assert.Equal(-1, form.Controls("ComboBox2").SelectedIndex)
-        Assert.Equal(-1, form.Controls("ComboBox3").SelectedIndex)
+        Assert.Equal({Nothing, Nothing, "", Nothing, Nothing}, Shown(form))
     End Sub
 
     <Fact>
     Public Sub AValueThatMatchesNoBranch_SelectsNothing_AndApplyLeavesItsLine()
         Dim before = WriteIni(language:="xx,yy")
         Dim form = Open()
-        Assert.Equal(-1, form.Controls("ComboBox2").SelectedIndex)
+        Assert.Null(Shown(form)(3))
         form.Controls("Button1").PerformClick()
         Assert.Equal(before, File.ReadAllLines("rna.ini"))
     End Sub
