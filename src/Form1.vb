@@ -11,8 +11,9 @@ Public Class Form1
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' If opening or reading fails, the empty Catch drops the error. Values read before the
-        ' failure stay in the labels, and the checks below still run on them.
+        ' If opening or reading fails, the Catch shows the error and turns Apply off, since Apply
+        ' rewrites this same file. Values read before the failure stay in the labels, and the
+        ' checks below still run on them.
         Try
 
             Dim fileReader As System.IO.StreamReader = New System.IO.StreamReader("rna.ini")
@@ -82,7 +83,9 @@ Public Class Form1
             Label10.Text = Label10.Text + (fileReader.ReadLine)
 
             fileReader.Close()
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Button1.Enabled = False
         End Try
 
         ' Label2, Label3, Label4 and Label10 start with no text, so after the read each holds only

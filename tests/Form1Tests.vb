@@ -75,7 +75,11 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub WithoutRnaIni_TheFormOpensWithNothingSelected()
+        ' Load reports the missing file in a message box; close it as a user would.
+        Dim closer As New Timer With {.Interval = 200, .Enabled = True}
+        AddHandler closer.Tick, Sub() Application.OpenForms.OfType(Of Form)().Where(Function(box) TypeOf box IsNot Form1).ToList().ForEach(Sub(box) box.Close())
         Dim form = Open()
+        closer.Dispose()
         Assert.True(form.Visible)
         Assert.Equal({Nothing, Nothing, "", Nothing, Nothing}, Shown(form))
     End Sub
@@ -101,6 +105,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub Play_StartsTheGameInTheWorkingDirectory()
+        WriteIni()
         ' The test's own game: a script under the file name that Play starts, writing where it ran.
         File.WriteAllText("fifa.exe", "#!/bin/sh" & vbLf & "pwd > started" & vbLf)
         Process.Start("chmod", "+x fifa.exe").WaitForExit()
